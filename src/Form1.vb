@@ -41,7 +41,7 @@ Public Class Form1
         DataGridView1.Columns(2).Name = "현재판가(원)"
         DataGridView1.Columns(3).Name = "이익금(원)"
         DataGridView1.Columns(4).Name = "수익률(%)"
-        DataGridView1.Columns(1).Width = 80
+        DataGridView1.Columns(0).Width = 80
         DataGridView1.Columns(1).Width = 140
         DataGridView1.Columns(2).Width = 100
         DataGridView1.Columns(3).Width = 80

@@ -40,4 +40,41 @@ Public Class Form1Tests
             Assert.Equal("1개 짜리 | 16,000 | 20,000 | 6,000 | 60.00%", RowText(form, 0))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Table_PurchasePriceRefillsAllTenRowsWithRedAndGreenMargins()
+        Using form = ShowForm("12", "12000", "1800", "2500", True, False)
+            ' 12000 * 0.88 - 1800 = 8760 to spend on a bundle; at 4380 a unit, 2 break even.
+            form.TextBox3.Text = "4380"
+            Assert.Equal(10, form.DataGridView1.Rows.Count)
+            Assert.Equal("1개 짜리 | 8,760 | 12,000 | 4,380 | 100.00%", RowText(form, 0))
+            Assert.Equal("2개 짜리 | 4,380 | 12,000 |  | 0.00%", RowText(form, 1))
+            Assert.Equal("10개 짜리 | 876 | 12,000 | -35,040 | -80.00%", RowText(form, 9))
+            Assert.Equal({Color.Green, Color.Green, Color.Red},
+                         {0, 1, 9}.Select(Function(r) form.DataGridView1.Rows(r).Cells(4).Style.ForeColor))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Shipping_PaidShippingAddsTheCustomerFeeAndOnlyOneChoiceIsChecked()
+        Using form = ShowForm("12", "12000", "1800", "2500", True, False)
+            Assert.Equal("8,760", form.DataGridView1.Rows(0).Cells(1).Value)
+            form.RadioButton_Customer.PerformClick()
+            Assert.Equal("11,260", form.DataGridView1.Rows(0).Cells(1).Value)
+            Assert.Equal({False, True}, {form.RadioButton_Seller.Checked, form.RadioButton_Customer.Checked})
+            form.RadioButton_Seller.PerformClick()
+            Assert.Equal("8,760", form.DataGridView1.Rows(0).Cells(1).Value)
+            Assert.Equal({True, False}, {form.RadioButton_Seller.Checked, form.RadioButton_Customer.Checked})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Table_EmptyOrNonNumericBoxesCountAsZeroAndZeroPurchasePriceDoesNotThrow()
+        Using form = ShowForm("x", "", "1800", "2500", True, False)
+            form.TextBox3.Text = "0"
+            ' 0 * (1 - 0) - 1800 = -1800, and the margin divides by a zero cost.
+            Assert.StartsWith("1개 짜리 | -1,800 |  | -1,800 | ", RowText(form, 0))
+            Assert.Equal(Color.Red, form.DataGridView1.Rows(0).Cells(4).Style.ForeColor)
+        End Using
+    End Sub
 End Class
