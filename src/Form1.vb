@@ -13,8 +13,9 @@ Public Class Form1
         My.Settings.DeliverySeller = txtDeliverySeller.Text
         My.Settings.Rate = txtCommission.Text
         My.Settings.SellPrice = txtSellPrice.Text
-        My.Settings.DeliverySeller = txtDeliverySeller.Text
+        My.Settings.DeliveryCustomer = txtDeliveryCustomer.Text
         My.Settings.RadioButton_Seller = RadioButton_Seller.Checked
+        My.Settings.chkWindowForm = chkWindowForm.Checked
 
     End Sub
 

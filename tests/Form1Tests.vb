@@ -77,4 +77,38 @@ Public Class Form1Tests
             Assert.Equal(Color.Red, form.DataGridView1.Rows(0).Cells(4).Style.ForeColor)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Remember_ClosingSavesEveryInputAndANewFormShowsThem()
+        Using form = ShowForm("12", "12000", "1800", "2500", True, True)
+            form.txtCommission.Text = "15"
+            form.txtSellPrice.Text = "30000"
+            form.txtDeliverySeller.Text = "2000"
+            form.txtDeliveryCustomer.Text = "3000"
+            form.RadioButton_Customer.PerformClick()
+            form.chkWindowForm.Checked = False
+            form.Close()
+        End Using
+        With WindowsApplication1.My.Settings
+            Assert.Equal({"15", "30000", "2000", "3000"}, {.Rate, .SellPrice, .DeliverySeller, .DeliveryCustomer})
+            Assert.Equal({False, False}, {.RadioButton_Seller, .chkWindowForm})
+        End With
+        Using form As New Form1()
+            form.Show()
+            Assert.Equal({"15", "30000", "2000", "3000"},
+                         {form.txtCommission.Text, form.txtSellPrice.Text, form.txtDeliverySeller.Text, form.txtDeliveryCustomer.Text})
+            Assert.Equal({False, True, False}, {form.RadioButton_Seller.Checked, form.RadioButton_Customer.Checked, form.chkWindowForm.Checked})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AlwaysOnTop_TickingAndUntickingSetsAndClearsTopMost()
+        Using form = ShowForm("12", "12000", "1800", "2500", True, False)
+            Assert.False(form.TopMost)
+            form.chkWindowForm.Checked = True
+            Assert.True(form.TopMost)
+            form.chkWindowForm.Checked = False
+            Assert.False(form.TopMost)
+        End Using
+    End Sub
 End Class
