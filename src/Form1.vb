@@ -212,6 +212,10 @@ Public Class Form1
         System.Diagnostics.Process.Start("https://wing.coupang.com/login")
     End Sub
 
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        System.Diagnostics.Process.Start(LinkLabel1.Text)
+    End Sub
+
     Private Sub txtDeliverySeller_TextChanged_1(sender As Object, e As EventArgs) Handles txtDeliverySeller.TextChanged
         txtSellPrice_TextChanged(sender, e)
     End Sub
