@@ -29,7 +29,7 @@ Partial Class Form1
         Me.Label4 = New System.Windows.Forms.Label()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.txtPurchasePrice = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.txtSellPrice = New System.Windows.Forms.TextBox()
@@ -115,15 +115,15 @@ Partial Class Form1
         Me.Label5.Text = "포장비용 미포함"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'TextBox3
+        'txtPurchasePrice
         '
-        Me.TextBox3.Font = New System.Drawing.Font("Gulim", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
-        Me.TextBox3.Location = New System.Drawing.Point(138, 49)
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(108, 26)
-        Me.TextBox3.TabIndex = 3
-        Me.TextBox3.Text = "10000"
-        Me.TextBox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txtPurchasePrice.Font = New System.Drawing.Font("Gulim", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.txtPurchasePrice.Location = New System.Drawing.Point(138, 49)
+        Me.txtPurchasePrice.Name = "txtPurchasePrice"
+        Me.txtPurchasePrice.Size = New System.Drawing.Size(108, 26)
+        Me.txtPurchasePrice.TabIndex = 3
+        Me.txtPurchasePrice.Text = "10000"
+        Me.txtPurchasePrice.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label6
         '
@@ -159,7 +159,7 @@ Partial Class Form1
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.txtCommission)
-        Me.GroupBox1.Controls.Add(Me.TextBox3)
+        Me.GroupBox1.Controls.Add(Me.txtPurchasePrice)
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.Label6)
         Me.GroupBox1.Controls.Add(Me.Label1)
@@ -360,7 +360,7 @@ Partial Class Form1
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPurchasePrice As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents txtSellPrice As System.Windows.Forms.TextBox

@@ -119,12 +119,12 @@ Public Class Form1
                 DataGridView1.Rows(i - 1).Cells(2).Value = Format(mysellprice, "##,###")
                 ' Profit for a bundle of i units at the current price, e.g. 8760 - 10000 * 2 =
                 ' -11240.
-                myFinalProfit = NoMarginPrice - Val(TextBox3.Text) * i
+                myFinalProfit = NoMarginPrice - Val(txtPurchasePrice.Text) * i
                 DataGridView1.Rows(i - 1).Cells(3).Value = Format(myFinalProfit, "##,###")
                 ' Margin is profit over the bundle's total cost, kept to two decimals: -11240 /
                 ' 10000 * 10000 = -11240, then / 2 = -5620, then / 100 = -56.2. The division is
                 ' Double, so a zero unit cost gives infinity or NaN, not an exception.
-                myProfit = myFinalProfit / Val(TextBox3.Text) * 10000
+                myProfit = myFinalProfit / Val(txtPurchasePrice.Text) * 10000
                 myProfit = Math.Round(myProfit / i, 0)
                 myProfit /= 100
                 ' The "%" format multiplies by 100, hence the division: -56.2 / 100 shows as
@@ -145,7 +145,7 @@ Public Class Form1
         txtSellPrice_TextChanged(sender, e)
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox3.TextChanged
+    Private Sub txtPurchasePrice_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtPurchasePrice.TextChanged
         txtSellPrice_TextChanged(sender, e)
     End Sub
 

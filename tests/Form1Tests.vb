@@ -31,7 +31,7 @@ Public Class Form1Tests
     Public Sub Start_ShowsTheSavedInputsAndFillsTheTable()
         Using form = ShowForm("10", "20000", "2000", "3000", True, True)
             Assert.Equal({"10", "10000", "20000", "2000", "3000"},
-                         {form.txtCommission.Text, form.TextBox3.Text, form.txtSellPrice.Text, form.txtDeliverySeller.Text, form.txtDeliveryCustomer.Text})
+                         {form.txtCommission.Text, form.txtPurchasePrice.Text, form.txtSellPrice.Text, form.txtDeliverySeller.Text, form.txtDeliveryCustomer.Text})
             Assert.True(form.RadioButton_Seller.Checked)
             Assert.False(form.RadioButton_Customer.Checked)
             Assert.True(form.chkWindowForm.Checked)
@@ -45,7 +45,7 @@ Public Class Form1Tests
     Public Sub Table_PurchasePriceRefillsAllTenRowsWithRedAndGreenMargins()
         Using form = ShowForm("12", "12000", "1800", "2500", True, False)
             ' 12000 * 0.88 - 1800 = 8760 to spend on a bundle; at 4380 a unit, 2 break even.
-            form.TextBox3.Text = "4380"
+            form.txtPurchasePrice.Text = "4380"
             Assert.Equal(10, form.DataGridView1.Rows.Count)
             Assert.Equal("1개 짜리 | 8,760 | 12,000 | 4,380 | 100.00%", RowText(form, 0))
             Assert.Equal("2개 짜리 | 4,380 | 12,000 |  | 0.00%", RowText(form, 1))
@@ -71,7 +71,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub Table_EmptyOrNonNumericBoxesCountAsZeroAndZeroPurchasePriceDoesNotThrow()
         Using form = ShowForm("x", "", "1800", "2500", True, False)
-            form.TextBox3.Text = "0"
+            form.txtPurchasePrice.Text = "0"
             ' 0 * (1 - 0) - 1800 = -1800, and the margin divides by a zero cost.
             Assert.StartsWith("1개 짜리 | -1,800 |  | -1,800 | ", RowText(form, 0))
             Assert.Equal(Color.Red, form.DataGridView1.Rows(0).Cells(4).Style.ForeColor)
