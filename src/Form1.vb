@@ -7,8 +7,6 @@ Imports System.Windows.Forms.DataGridView
 ''' </summary>
 Public Class Form1
 
-    Dim tempDeliveryFee As Integer
-
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.DeliverySeller = txtDeliverySeller.Text
         My.Settings.Rate = txtCommission.Text
@@ -31,7 +29,6 @@ Public Class Form1
         Else
             RadioButton_Customer.Checked = True
         End If
-        tempDeliveryFee = Val(My.Settings.DeliverySeller)
         ' Fills the grid from the restored inputs.
         txtSellPrice_TextChanged(sender, e)
 
@@ -103,8 +100,6 @@ Public Class Form1
 
             NoMarginPrice = NoMarginPrice + (Val(txtDeliveryCustomer.Text) - Val(txtDeliverySeller.Text))
         End If
-        Dim NoMarginPrice1 As Integer = Convert.ToInt32(Math.Round(NoMarginPrice, 0))
-        Dim myText As String = Format(NoMarginPrice1, "##,###")
 
         '이제 이익금을 구한다
         For i = 1 To 10
@@ -114,7 +109,7 @@ Public Class Form1
                 DataGridView1.Rows(i - 1).Cells(0).Value = i.ToString + "개 짜리"
                 ' Break-even unit cost for a bundle of i, e.g. 8760 / 2 = 4380. "##,###" renders
                 ' zero as an empty cell.
-                DataGridView1.Rows(i - 1).Cells(1).Value = Format(NoMarginPrice1 / i, "##,###")
+                DataGridView1.Rows(i - 1).Cells(1).Value = Format(NoMarginPrice / i, "##,###")
                 Dim mysellprice As Integer = Val(txtSellPrice.Text)
                 DataGridView1.Rows(i - 1).Cells(2).Value = Format(mysellprice, "##,###")
                 ' Profit for a bundle of i units at the current price, e.g. 8760 - 10000 * 2 =
