@@ -78,7 +78,7 @@ Public Class Form1
         DataGridView1.RowCount = 10
         DataGridView1.ColumnCount = 5
 
-        Dim myProfit As Double
+        Dim myMargin As Double
         Dim i, myFinalProfit, NoMarginPrice As Integer
 
         ' Example with the defaults: 12000 * (1 - 12/100) = 10560. The seller branch gives 10560 -
@@ -119,14 +119,14 @@ Public Class Form1
                 ' Margin is profit over the bundle's total cost, kept to two decimals: -11240 /
                 ' 10000 * 10000 = -11240, then / 2 = -5620, then / 100 = -56.2. The division is
                 ' Double, so a zero unit cost gives infinity or NaN, not an exception.
-                myProfit = myFinalProfit / Val(txtPurchasePrice.Text) * 10000
-                myProfit = Math.Round(myProfit / i, 0)
-                myProfit /= 100
+                myMargin = myFinalProfit / Val(txtPurchasePrice.Text) * 10000
+                myMargin = Math.Round(myMargin / i, 0)
+                myMargin /= 100
                 ' The "%" format multiplies by 100, hence the division: -56.2 / 100 shows as
                 ' -56.20%.
-                DataGridView1.Rows(i - 1).Cells(4).Value = Format(Val(myProfit.ToString) / 100, "0.00%")
+                DataGridView1.Rows(i - 1).Cells(4).Value = Format(Val(myMargin.ToString) / 100, "0.00%")
                 ' A zero margin counts as green.
-                If myProfit >= 0 Then
+                If myMargin >= 0 Then
                     DataGridView1.Rows(i - 1).Cells(4).Style.ForeColor = Color.Green
                 Else
                     DataGridView1.Rows(i - 1).Cells(4).Style.ForeColor = Color.Red
